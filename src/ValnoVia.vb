@@ -108,65 +108,65 @@ Public Class ValnoVia
             xnReceiver = xdco.SelectSingleNode("//StoreDetails/Store")
             ' The Store element must carry Precision. It becomes the format string of the amount
             ' cells, and a missing attribute fails here on a null node.
-            precision = xnReceiver.Attributes.Item("Precision").Value
+            precision = xnReceiver.Attributes("Precision").Value
             stepnumber = "7"
 
 
             ' An empty brand name falls back to the client name from setup.
-            If xnReceiver.Attributes.Item("StoreBrandName").Value <> String.Empty Then
-                strStoreName = xnReceiver.Attributes.Item("StoreBrandName").Value
+            If xnReceiver.Attributes("StoreBrandName").Value <> String.Empty Then
+                strStoreName = xnReceiver.Attributes("StoreBrandName").Value
             Else
                 strStoreName = Shopaid.Data4Sql.Setup.GetClientName(Con)
             End If
             ' TransId is compared as a number, so a non-numeric value raises a cast error. Only
             ' value 55 fills the store and receiver blocks.
-            If xnHeader.Attributes.Item("TransId").Value = 55 Then
+            If xnHeader.Attributes("TransId").Value = 55 Then
 
                 With myrpt4ValnoVia
                     .lblStoreName.Text = strStoreName
 
                     ' The address parts are joined as "A1,A2,A3 - P". Address3 carries no trailing
                     ' comma, and empty parts are skipped.
-                    If xnReceiver.Attributes.Item("Address1").Value <> "" Then
-                        strReceiverDetails.Append(xnReceiver.Attributes.Item("Address1").Value & ",")
+                    If xnReceiver.Attributes("Address1").Value <> "" Then
+                        strReceiverDetails.Append(xnReceiver.Attributes("Address1").Value & ",")
                     End If
 
-                    If xnReceiver.Attributes.Item("Address2").Value <> "" Then
-                        strReceiverDetails.Append(xnReceiver.Attributes.Item("Address2").Value & ",")
+                    If xnReceiver.Attributes("Address2").Value <> "" Then
+                        strReceiverDetails.Append(xnReceiver.Attributes("Address2").Value & ",")
                     End If
 
-                    If xnReceiver.Attributes.Item("Address3").Value <> "" Then
-                        strReceiverDetails.Append(xnReceiver.Attributes.Item("Address3").Value)
+                    If xnReceiver.Attributes("Address3").Value <> "" Then
+                        strReceiverDetails.Append(xnReceiver.Attributes("Address3").Value)
                     End If
-                    If xnReceiver.Attributes.Item("Pincode").Value IsNot Nothing And xnReceiver.Attributes.Item("Pincode").Value <> "" Then
-                        strReceiverDetails.Append(" - " & xnReceiver.Attributes.Item("Pincode").Value)
+                    If xnReceiver.Attributes("Pincode").Value IsNot Nothing And xnReceiver.Attributes("Pincode").Value <> "" Then
+                        strReceiverDetails.Append(" - " & xnReceiver.Attributes("Pincode").Value)
                     End If
                     .lblStoreAddress1.Text = strReceiverDetails.ToString
 
                     ' Phone and TIN each end with a line break so that every entry prints on its
                     ' own row. CST comes last and has no break.
-                    If xnReceiver.Attributes.Item("LandLine").Value <> "" Then strStoreDetails.Append("Phone : " & xnReceiver.Attributes.Item("LandLine").Value & vbCrLf)
-                    If xnReceiver.Attributes.Item("TINNumber").Value <> "" Then strStoreDetails.Append("TIN No : " & xnReceiver.Attributes.Item("TINNumber").Value & vbCrLf)
-                    If xnReceiver.Attributes.Item("CSTNumber").Value <> "" Then strStoreDetails.Append("CST :" & xnReceiver.Attributes.Item("CSTNumber").Value)
+                    If xnReceiver.Attributes("LandLine").Value <> "" Then strStoreDetails.Append("Phone : " & xnReceiver.Attributes("LandLine").Value & vbCrLf)
+                    If xnReceiver.Attributes("TINNumber").Value <> "" Then strStoreDetails.Append("TIN No : " & xnReceiver.Attributes("TINNumber").Value & vbCrLf)
+                    If xnReceiver.Attributes("CSTNumber").Value <> "" Then strStoreDetails.Append("CST :" & xnReceiver.Attributes("CSTNumber").Value)
                     .lblStoreAddress2.Text = strStoreDetails.ToString
 
                     ' The receiver name label holds "CustomerName," followed by Address1. If the
                     ' name is empty, Address1 is added after whatever text the label already
                     ' holds.
-                    If xnHeader.Attributes.Item("CustomerName").Value <> "" Then .txtReceiverName.Text = xnHeader.Attributes.Item("CustomerName").Value & ","
-                    If xnHeader.Attributes.Item("Address1").Value <> "" Then .txtReceiverName.Text = .txtReceiverName.Text & xnHeader.Attributes.Item("Address1").Value
+                    If xnHeader.Attributes("CustomerName").Value <> "" Then .txtReceiverName.Text = xnHeader.Attributes("CustomerName").Value & ","
+                    If xnHeader.Attributes("Address1").Value <> "" Then .txtReceiverName.Text = .txtReceiverName.Text & xnHeader.Attributes("Address1").Value
                     ' Address2 and Address3 go to the second receiver label, joined the same way.
-                    If xnHeader.Attributes.Item("Address2").Value <> "" Then .txtReceiverAddress.Text = xnHeader.Attributes.Item("Address2").Value & ","
-                    If xnHeader.Attributes.Item("Address3").Value <> "" Then .txtReceiverAddress.Text = .txtReceiverAddress.Text & xnHeader.Attributes.Item("Address3").Value
+                    If xnHeader.Attributes("Address2").Value <> "" Then .txtReceiverAddress.Text = xnHeader.Attributes("Address2").Value & ","
+                    If xnHeader.Attributes("Address3").Value <> "" Then .txtReceiverAddress.Text = .txtReceiverAddress.Text & xnHeader.Attributes("Address3").Value
                     .lblStoreAddress1.Text = strReceiverDetails.ToString
                 End With
             End If
             stepnumber = "8"
             With myrpt4ValnoVia
-                .txtISN.Text = xnHeader.Attributes.Item("BillNumber").Value
+                .txtISN.Text = xnHeader.Attributes("BillNumber").Value
 
-                .txtBillDate.Text = xnHeader.Attributes.Item("BillDate").Value
-                .txtInvNo.Text = xnHeader.Attributes.Item("AdditionalInformation").Value
+                .txtBillDate.Text = xnHeader.Attributes("BillDate").Value
+                .txtInvNo.Text = xnHeader.Attributes("AdditionalInformation").Value
 
             End With
             stepnumber = "2"
@@ -208,9 +208,9 @@ Public Class ValnoVia
 
                 ' The totals come from the header rather than from summing rows, so padding rows
                 ' do not change them. They are shown unformatted.
-                .cellGrossAmount.Text = xnHeader.Attributes.Item("GrossAmount").Value
-                .cellGrossTaxAmount.Text = xnHeader.Attributes.Item("TotalVAT").Value
-                .cellGrossTotalAmount.Text = xnHeader.Attributes.Item("BillAmount").Value
+                .cellGrossAmount.Text = xnHeader.Attributes("GrossAmount").Value
+                .cellGrossTaxAmount.Text = xnHeader.Attributes("TotalVAT").Value
+                .cellGrossTotalAmount.Text = xnHeader.Attributes("BillAmount").Value
 
             End With
 
