@@ -1,7 +1,5 @@
 ' Stand-in for the host's internal sales bill helper: it runs the header and detail procedures of
 ' the host's database for the bill that the parameters select.
-Imports Fennoren.Web.Help
-
 Namespace Fennoren.Web.Util4ISPrint
 
     Public Class ISBillHelper
@@ -29,7 +27,7 @@ Namespace Fennoren.Web.Util4ISPrint
         ' Reads BDate, BSeries, BNumber and SCode, then clears the table: the caller adds the same
         ' keys again for its next call.
         Private Shared Function BillProcedure(ByVal con As DbConnection, ByVal name As String, ByVal parameters As Hashtable) As DbCommand
-            Dim cmd = Helper.Procedure(con, name, parameters("BDate"), parameters("BSeries"), parameters("BNumber"), parameters("SCode"))
+            Dim cmd = Help.Helper.Procedure(con, name, parameters("BDate"), parameters("BSeries"), parameters("BNumber"), parameters("SCode"))
             parameters.Clear()
             Return cmd
         End Function
