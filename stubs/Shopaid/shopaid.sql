@@ -52,10 +52,10 @@ CREATE FUNCTION ssp_GetStoreDetails4PrintOut(p_store integer) RETURNS text LANGU
         'No store details for store ' || p_store)
 $$;
 
--- The header of the bill that date, series, number and store select.
+-- The header of the bill that date, series, number and store select, or an error text.
 CREATE FUNCTION ssp_GetInternalSalesHeader4Print(p_date timestamp, p_series text, p_number integer, p_store integer)
 RETURNS text LANGUAGE sql AS $$
-    SELECT xmlelement(name "BillInfo", xmlelement(name "BillHeader", xmlattributes(
+    SELECT coalesce((SELECT xmlelement(name "BillInfo", xmlelement(name "BillHeader", xmlattributes(
         h.TransId AS "TransId", coalesce(h.CustomerName, '') AS "CustomerName",
         coalesce(h.Address1, '') AS "Address1", coalesce(h.Address2, '') AS "Address2",
         coalesce(h.Address3, '') AS "Address3", h.BillNumber AS "BillNumber",
@@ -63,7 +63,8 @@ RETURNS text LANGUAGE sql AS $$
         coalesce(h.AdditionalInformation, '') AS "AdditionalInformation",
         h.GrossAmount AS "GrossAmount", h.TotalVAT AS "TotalVAT", h.BillAmount AS "BillAmount")))::text
     FROM InternalSalesHeader h
-    WHERE h.BillDate = p_date::date AND h.BillSeries = p_series AND h.BillNumber = p_number AND h.StoreCode = p_store
+    WHERE h.BillDate = p_date::date AND h.BillSeries = p_series AND h.BillNumber = p_number AND h.StoreCode = p_store),
+        'No bill ' || p_series || '/' || p_number || ' of ' || to_char(p_date, 'DD/MM/YYYY') || ' for store ' || p_store)
 $$;
 
 -- The items of that bill, in line order.
