@@ -91,6 +91,8 @@ Public Class ValnoVia
             If billno.Contains("<BillInfo>") Then
                 xd = New Xml.XmlDocument
                 xd.LoadXml(billno)
+            Else
+                Throw New ApplicationException(billno & "-ssp_GetInternalSalesHeader4Print")
             End If
 
             xnHeader = xd.DocumentElement.SelectSingleNode("//BillInfo/BillHeader")

@@ -104,12 +104,16 @@ Public Class ValnoViaTests
     End Sub
 
     <Fact>
-    Public Sub FailsWithTheProcedureNameForAStoreWithoutDetails()
+    Public Sub FailsWithTheProcedureNameForAStoreWithoutDetailsOrAMissingBill()
         MakeBill(905, Nothing, 55, 1)
 
         Dim ex = Assert.Throws(Of ApplicationException)(Function() Print(905))
         Assert.EndsWith("-ssp_GetStoreDetails4PrintOut", ex.Message)
         Assert.Equal(ConnectionState.Closed, Fennoren.Web.Help.Helper.GetConnection().State)
+
+        Exec("DELETE FROM InternalSalesHeader WHERE StoreCode = @p0", 905)
+        ex = Assert.Throws(Of ApplicationException)(Function() Print(905))
+        Assert.Equal("No bill T/1 of 01/08/2026 for store 905-ssp_GetInternalSalesHeader4Print", ex.Message)
     End Sub
 
 End Class
