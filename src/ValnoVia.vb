@@ -1,8 +1,7 @@
 Imports Fennoren.Shopaid.Interfaces
 Imports Fennoren
-Imports Fennoren.InternalSales.Transaction.RPT4ISBill
 Imports System.Text
-Imports Fennoren.SHOPAID
+Imports Fennoren.Shopaid
 Imports System
 Imports System.Collections
 Imports System.IO
@@ -37,7 +36,7 @@ Public Class ValnoVia
         Dim stepnumber As String = "1"
         Dim strReceiverDetails As New System.Text.StringBuilder
         Dim strStoreDetails As New System.Text.StringBuilder
-        Dim xd As xml.XmlDocument
+        Dim xd As Xml.XmlDocument
         Dim ht_Parameters As Collections.Hashtable
         Dim billno As String
         Dim dtDetails As DataSet
