@@ -34,23 +34,23 @@ Public Class ValnoVia
     ''' </summary>
     Public Function CreatePrint() As Object Implements Fennoren.Shopaid.Interfaces.IISPrint.CreatePrint
         Dim stepnumber As String = "1"
-        Dim strReceiverDetails As New System.Text.StringBuilder
+        Dim strStoreAddress As New System.Text.StringBuilder
         Dim strStoreDetails As New System.Text.StringBuilder
         Dim xd As Xml.XmlDocument
         Dim ht_Parameters As Collections.Hashtable
-        Dim billno As String
+        Dim stxHeader As String
         Dim dtDetails As DataSet
         Dim strStoreName As String
 
         Dim maxrows As Integer
-        Dim stoxmlvalue As String 'Value from stored prcoedure
+        Dim stxDetails As String 'Value from stored procedure
         Dim myrpt4ValnoVia As RISPrint4ValnoVia
         Dim precision As String
         Dim stxIO As StringReader
-        Dim stxReceiver As String
+        Dim stxStore As String
         Dim xnHeader As Xml.XmlNode
-        Dim xnReceiver As Xml.XmlNode
-        Dim xdco As Xml.XmlDocument
+        Dim xnStore As Xml.XmlNode
+        Dim xdStore As Xml.XmlDocument
         Dim j As Integer
         Dim dr As DataRow
         Dim drr As DataRow
@@ -70,16 +70,16 @@ Public Class ValnoVia
             ht_Parameters.Add("BSeries", Print_TransactionSeries)
             ht_Parameters.Add("BNumber", Print_TransactionNumber)
             ht_Parameters.Add("SCode", Print_StoreCode)
-            billno = Web.Util4ISPrint.ISBillHelper.GetInternalSalesHeader4Print(Con, ht_Parameters)
+            stxHeader = Web.Util4ISPrint.ISBillHelper.GetInternalSalesHeader4Print(Con, ht_Parameters)
             stepnumber = "3"
             ht_Parameters.Add("BDate", Print_TransactionDate)
             ht_Parameters.Add("BSeries", Print_TransactionSeries)
             ht_Parameters.Add("BNumber", Print_TransactionNumber)
             ht_Parameters.Add("SCode", Print_StoreCode)
 
-            stoxmlvalue = Web.Util4ISPrint.ISBillHelper.GetInternalSalesDetail4Print(Con, ht_Parameters)
+            stxDetails = Web.Util4ISPrint.ISBillHelper.GetInternalSalesDetail4Print(Con, ht_Parameters)
             stepnumber = "4"
-            stxIO = New StringReader(stoxmlvalue)
+            stxIO = New StringReader(stxDetails)
             dtDetails = New DataSet
             dtDetails.ReadXml(stxIO)
             ' The bindings below use paths such as "Products.ProductCode". Renaming this table, or
@@ -87,11 +87,11 @@ Public Class ValnoVia
             dtDetails.Tables(0).TableName = "Products"
             stepnumber = "5"
 
-            If billno.Contains("<BillInfo>") Then
+            If stxHeader.Contains("<BillInfo>") Then
                 xd = New Xml.XmlDocument
-                xd.LoadXml(billno)
+                xd.LoadXml(stxHeader)
             Else
-                Throw New ApplicationException(billno & "-ssp_GetInternalSalesHeader4Print")
+                Throw New ApplicationException(stxHeader & "-ssp_GetInternalSalesHeader4Print")
             End If
 
             xnHeader = xd.DocumentElement.SelectSingleNode("//BillInfo/BillHeader")
@@ -99,23 +99,23 @@ Public Class ValnoVia
             stepnumber = "6"
             ' A result without a StoreDetails element is treated as an error text. It is thrown
             ' with the procedure name appended.
-            stxReceiver = Web.Help.Helper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", StoreCode)
-            If stxReceiver.Contains("<StoreDetails>") Then
-                xdco = New Xml.XmlDocument
-                xdco.LoadXml(stxReceiver)
+            stxStore = Web.Help.Helper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", StoreCode)
+            If stxStore.Contains("<StoreDetails>") Then
+                xdStore = New Xml.XmlDocument
+                xdStore.LoadXml(stxStore)
             Else
-                Throw New ApplicationException(stxReceiver & "-ssp_GetStoreDetails4PrintOut")
+                Throw New ApplicationException(stxStore & "-ssp_GetStoreDetails4PrintOut")
             End If
-            xnReceiver = xdco.SelectSingleNode("//StoreDetails/Store")
+            xnStore = xdStore.SelectSingleNode("//StoreDetails/Store")
             ' The Store element must carry Precision. It becomes the format string of the amount
             ' cells, and a missing attribute fails here on a null node.
-            precision = xnReceiver.Attributes("Precision").Value
+            precision = xnStore.Attributes("Precision").Value
             stepnumber = "7"
 
 
             ' An empty brand name falls back to the client name from setup.
-            If xnReceiver.Attributes("StoreBrandName").Value <> String.Empty Then
-                strStoreName = xnReceiver.Attributes("StoreBrandName").Value
+            If xnStore.Attributes("StoreBrandName").Value <> String.Empty Then
+                strStoreName = xnStore.Attributes("StoreBrandName").Value
             Else
                 strStoreName = Shopaid.Data4Sql.Setup.GetClientName(Con)
             End If
@@ -128,27 +128,27 @@ Public Class ValnoVia
 
                     ' The address parts are joined as "A1,A2,A3 - P". Address3 carries no trailing
                     ' comma, and empty parts are skipped.
-                    If xnReceiver.Attributes("Address1").Value <> "" Then
-                        strReceiverDetails.Append(xnReceiver.Attributes("Address1").Value & ",")
+                    If xnStore.Attributes("Address1").Value <> "" Then
+                        strStoreAddress.Append(xnStore.Attributes("Address1").Value & ",")
                     End If
 
-                    If xnReceiver.Attributes("Address2").Value <> "" Then
-                        strReceiverDetails.Append(xnReceiver.Attributes("Address2").Value & ",")
+                    If xnStore.Attributes("Address2").Value <> "" Then
+                        strStoreAddress.Append(xnStore.Attributes("Address2").Value & ",")
                     End If
 
-                    If xnReceiver.Attributes("Address3").Value <> "" Then
-                        strReceiverDetails.Append(xnReceiver.Attributes("Address3").Value)
+                    If xnStore.Attributes("Address3").Value <> "" Then
+                        strStoreAddress.Append(xnStore.Attributes("Address3").Value)
                     End If
-                    If xnReceiver.Attributes("Pincode").Value IsNot Nothing And xnReceiver.Attributes("Pincode").Value <> "" Then
-                        strReceiverDetails.Append(" - " & xnReceiver.Attributes("Pincode").Value)
+                    If xnStore.Attributes("Pincode").Value IsNot Nothing And xnStore.Attributes("Pincode").Value <> "" Then
+                        strStoreAddress.Append(" - " & xnStore.Attributes("Pincode").Value)
                     End If
-                    .lblStoreAddress1.Text = strReceiverDetails.ToString
+                    .lblStoreAddress1.Text = strStoreAddress.ToString
 
                     ' Phone and TIN each end with a line break so that every entry prints on its
                     ' own row. CST comes last and has no break.
-                    If xnReceiver.Attributes("LandLine").Value <> "" Then strStoreDetails.Append("Phone : " & xnReceiver.Attributes("LandLine").Value & vbCrLf)
-                    If xnReceiver.Attributes("TINNumber").Value <> "" Then strStoreDetails.Append("TIN No : " & xnReceiver.Attributes("TINNumber").Value & vbCrLf)
-                    If xnReceiver.Attributes("CSTNumber").Value <> "" Then strStoreDetails.Append("CST :" & xnReceiver.Attributes("CSTNumber").Value)
+                    If xnStore.Attributes("LandLine").Value <> "" Then strStoreDetails.Append("Phone : " & xnStore.Attributes("LandLine").Value & vbCrLf)
+                    If xnStore.Attributes("TINNumber").Value <> "" Then strStoreDetails.Append("TIN No : " & xnStore.Attributes("TINNumber").Value & vbCrLf)
+                    If xnStore.Attributes("CSTNumber").Value <> "" Then strStoreDetails.Append("CST :" & xnStore.Attributes("CSTNumber").Value)
                     .lblStoreAddress2.Text = strStoreDetails.ToString
 
                     ' The receiver name label holds "CustomerName," followed by Address1. If the
@@ -159,7 +159,7 @@ Public Class ValnoVia
                     ' Address2 and Address3 go to the second receiver label, joined the same way.
                     If xnHeader.Attributes("Address2").Value <> "" Then .txtReceiverAddress.Text = xnHeader.Attributes("Address2").Value & ","
                     If xnHeader.Attributes("Address3").Value <> "" Then .txtReceiverAddress.Text = .txtReceiverAddress.Text & xnHeader.Attributes("Address3").Value
-                    .lblStoreAddress1.Text = strReceiverDetails.ToString
+                    .lblStoreAddress1.Text = strStoreAddress.ToString
                 End With
             End If
             stepnumber = "8"
