@@ -53,7 +53,6 @@ Public Class ValnoVia
         Dim xdStore As Xml.XmlDocument
         Dim j As Integer
         Dim dr As DataRow
-        Dim drr As DataRow
         Dim ex As Exception
 
 
@@ -187,8 +186,8 @@ Public Class ValnoVia
                 ' With 45 items, 45 Mod 30 = 15, so 16 blank rows are added and the list reaches
                 ' 61 rows.
                 For j = 0 To 30 - (maxrows Mod 30)
-                    drr = dtDetails.Tables(0).NewRow()
-                    dtDetails.Tables(0).Rows.Add(drr)
+                    dr = dtDetails.Tables(0).NewRow()
+                    dtDetails.Tables(0).Rows.Add(dr)
                 Next
 
             End If
