@@ -60,7 +60,7 @@ Partial Class RISPrint4ValnoVia
         Me.XrTableCell1 = New DevExpress.XtraReports.UI.XRTableCell
         Me.XrTableCell3 = New DevExpress.XtraReports.UI.XRTableCell
         Me.XrTableCell5 = New DevExpress.XtraReports.UI.XRTableCell
-        Me.sdf = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrTableCell4 = New DevExpress.XtraReports.UI.XRTableCell
         Me.XrTableCell6 = New DevExpress.XtraReports.UI.XRTableCell
         Me.XrTableCell7 = New DevExpress.XtraReports.UI.XRTableCell
         Me.XrTableCell8 = New DevExpress.XtraReports.UI.XRTableCell
@@ -505,7 +505,7 @@ Partial Class RISPrint4ValnoVia
         '
         'XrTableRow3
         '
-        Me.XrTableRow3.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell1, Me.XrTableCell3, Me.XrTableCell5, Me.sdf, Me.XrTableCell6, Me.XrTableCell7, Me.XrTableCell8, Me.XrTableCell9, Me.XrTableCell10})
+        Me.XrTableRow3.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell1, Me.XrTableCell3, Me.XrTableCell5, Me.XrTableCell4, Me.XrTableCell6, Me.XrTableCell7, Me.XrTableCell8, Me.XrTableCell9, Me.XrTableCell10})
         Me.XrTableRow3.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XrTableRow3.Name = "XrTableRow3"
         Me.XrTableRow3.Size = New System.Drawing.Size(758, 25)
@@ -543,13 +543,13 @@ Partial Class RISPrint4ValnoVia
         Me.XrTableCell5.Size = New System.Drawing.Size(50, 25)
         Me.XrTableCell5.Text = "UNITS"
         '
-        'sdf
+        'XrTableCell4
         '
-        Me.sdf.Location = New System.Drawing.Point(258, 0)
-        Me.sdf.Name = "sdf"
-        Me.sdf.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
-        Me.sdf.Size = New System.Drawing.Size(50, 25)
-        Me.sdf.Text = "QTY"
+        Me.XrTableCell4.Location = New System.Drawing.Point(258, 0)
+        Me.XrTableCell4.Name = "XrTableCell4"
+        Me.XrTableCell4.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrTableCell4.Size = New System.Drawing.Size(50, 25)
+        Me.XrTableCell4.Text = "QTY"
         '
         'XrTableCell6
         '
@@ -729,7 +729,7 @@ Partial Class RISPrint4ValnoVia
     Friend WithEvents cellGrossTaxAmount As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents cellGrossTotalAmount As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents cellQty As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents sdf As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell4 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents XrLabel8 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents cellGrossAmount As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents cellProductCode As DevExpress.XtraReports.UI.XRTableCell
